@@ -1,0 +1,5 @@
+''' <summary>
+''' What IOperations.derivative passes along for implicit differentiation.
+''' </summary>
+Public Class ImplicitInfo
+End Class
