@@ -5,15 +5,15 @@ Public MustInherit Class AbsOperBase
         Dim res As New algebraSolved06.StepHolder(Nothing)
         If insideAbs.hasVariableNoConst = False Then
             If insideAbs.numberOfTerms = 1 Then
-                Dim girl As New ExprStr(insideAbs.getExpr(0).str)
+                Dim term As New ExprStr(insideAbs.getExpr(0).str)
                 res.startPoly = beforeabs
                 res.endPoly = afterabs
                 Dim desc As String = "The_Real_Number_System.htm#Absolute_Value"
                 'start include sign with htm; absoluteValue#
                 Dim absStr As String
                 ' The explicit "+" shows that an absolute value is never negative.
-                absStr = "+" & girl.absNoSign
-                Dim explanation As String = "The absolute value of #" & girl.str & "# is #" & (absStr) & "#, so the absolute value symbols can be removed."
+                absStr = "+" & term.absNoSign
+                Dim explanation As String = "The absolute value of #" & term.str & "# is #" & (absStr) & "#, so the absolute value symbols can be removed."
                 'end include sign with htm; absoluteValue#
                 If (((beforeabs = "" Or beforeabs = "+") And afterabs = "")) Then
                     res.add(absStr, explanation, 1, insideAbs.str, desc, False, False, False)
