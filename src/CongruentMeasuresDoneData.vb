@@ -4,12 +4,12 @@ Public Class CongruentMeasuresDoneData
     Public cAngleMesId As Integer
     Public angMes As Integer
 
-    Public Sub New(ByVal aId As String, ByVal cAngleMes As String, ByVal angMesId As String)
+    Public Sub New(ByVal aId As String, ByVal cAngleMesId As String, ByVal angMes As String)
         angId = aId
         ' Text converts implicitly to Integer here; non-numeric text throws
         ' InvalidCastException.
-        cAngleMesId = cAngleMes
+        Me.cAngleMesId = cAngleMesId
 
-        angMes = angMesId
+        Me.angMes = angMes
     End Sub
 End Class
